@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents KryptonLinkLabel1 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents KryptonLabel15 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel18 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel19 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents KryptonButton2 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents lblOnlineAktivace As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage3 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage4 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents KryptonGroup15 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonTextBox2 As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonHeader15 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents ButtonSpecAny4 As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents KryptonGroup17 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents WebBrowser2 As System.Windows.Forms.WebBrowser
+    Friend WithEvents KryptonPalette1 As ComponentFactory.Krypton.Toolkit.KryptonPalette
+    Friend WithEvents timNeaktivováno As System.Windows.Forms.Timer
+    Friend WithEvents templistbox1 As System.Windows.Forms.ListBox
+    Friend WithEvents KryptonGroup6 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonHeader7 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents lblRbPan01 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbPbPriorita1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblRbTextA01 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblDetailNázev As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel23 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbPanel01 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbNázev01 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage01 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents RbButton01 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel05 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá05 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev05 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage05 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents RbButton05 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel04 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá04 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev04 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage04 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents RbButton04 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel03 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá03 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev03 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage03 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents RbButton03 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel02 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá02 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev02 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage02 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents RbButton02 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbZbývá01 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+End Class

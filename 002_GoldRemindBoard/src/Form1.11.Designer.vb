@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents lblRbPopis As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbPanel06 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá06 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev06 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage06 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton4 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel07 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá07 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev07 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage07 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton5 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel08 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá08 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev08 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage08 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton7 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel09 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá09 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev09 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage09 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton8 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel10 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá10 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev10 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage10 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton10 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel11 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá11 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev11 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage11 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton9 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton11 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton12 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel20 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbPbPriorita5 As System.Windows.Forms.PictureBox
+    Friend WithEvents RbPbPriorita4 As System.Windows.Forms.PictureBox
+    Friend WithEvents RbPbPriorita3 As System.Windows.Forms.PictureBox
+    Friend WithEvents RbPbPriorita2 As System.Windows.Forms.PictureBox
+    Friend WithEvents RbPanel12 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá12 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev12 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage12 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton13 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel13 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá13 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+End Class

@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents RbImage31 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton35 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel32 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá32 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev32 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage32 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton34 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel33 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá33 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev33 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage33 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton33 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel34 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá34 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev34 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage34 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton32 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel35 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá35 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev35 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage35 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton31 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel36 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá36 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev36 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage36 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton27 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel37 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá37 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev37 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage37 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton26 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel38 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá38 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev38 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage38 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton25 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel39 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá39 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev39 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage39 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton24 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel40 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá40 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev40 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+End Class

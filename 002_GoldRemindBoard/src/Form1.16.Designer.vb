@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents RbImage40 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton23 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel41 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá41 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev41 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage41 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton45 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel42 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá42 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev42 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage42 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton64 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel43 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá43 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev43 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage43 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton63 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel44 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá44 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev44 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage44 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton62 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel45 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá45 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev45 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage45 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton61 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel46 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá46 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev46 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage46 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton60 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel47 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá47 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev47 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage47 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton59 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel48 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá48 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev48 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage48 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton58 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel49 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá49 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev49 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+End Class

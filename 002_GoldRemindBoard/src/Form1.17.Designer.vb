@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents RbImage49 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton57 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel50 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá50 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev50 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage50 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton56 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel51 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá51 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev51 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage51 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton55 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel52 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá52 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev52 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage52 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton54 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel53 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá53 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev53 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage53 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton53 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel54 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá54 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev54 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage54 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton52 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel55 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá55 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev55 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage55 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton51 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel56 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá56 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev56 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage56 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton50 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel57 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá57 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev57 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage57 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton49 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel58 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá58 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev58 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+End Class

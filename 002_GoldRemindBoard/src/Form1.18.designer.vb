@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents RbImage58 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton48 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel59 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá59 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev59 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage59 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton47 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents RbPanel60 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents RbZbývá60 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbNázev60 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RbImage60 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonButton46 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonBorderEdge3 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents chbZelenýProgress As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents KryptonLabel33 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents chbOddělovač As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents KryptonLabel35 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonGroup11 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents HbPanel05 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents HbZbývá05 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbNázev05 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbImage05 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents HbPanel04 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents HbZbývá04 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbNázev04 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbImage04 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents HbPanel03 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents HbZbývá03 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbNázev03 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbImage03 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents HbPanel02 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents HbZbývá02 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbNázev02 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbImage02 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents HbPanel01 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents HbZbývá01 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbNázev01 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbImage01 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonHeader10 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents lbSvátkyLoad As System.Windows.Forms.ListBox
+    Friend WithEvents FlowLayoutPanel2 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents HbPanel06 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents HbZbývá06 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbNázev06 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbImage06 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents HbPanel07 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+End Class

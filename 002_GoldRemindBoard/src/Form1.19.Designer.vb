@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents HbZbývá07 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbNázev07 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbImage07 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents HbPanel08 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents HbZbývá08 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbNázev08 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbImage08 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents btnHolydayNext As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents btnHolyDayPreview As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents lblHbPan01 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents lblHolyNázev As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblHbPopis As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblHbNarKolik As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblHbTyp As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbPanel09 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents HbZbývá09 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbNázev09 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbImage09 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonGroup12 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonLabel36 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents timSlideNextInterval As System.Windows.Forms.Timer
+    Friend WithEvents timAddIcons As System.Windows.Forms.Timer
+    Friend WithEvents lbSvátky As ComponentFactory.Krypton.Toolkit.KryptonListBox
+    Friend WithEvents KryptonLabel37 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonButton65 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonGroup13 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonHeader11 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents KryptonButton66 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents numRoky As ComponentFactory.Krypton.Toolkit.KryptonNumericUpDown
+    Friend WithEvents rbOst As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents rbSva As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents KryptonLabel38 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents rbNar As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents KryptonButton67 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonComboBox1 As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Friend WithEvents ButtonSpecAny2 As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents KryptonLabel39 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel40 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel41 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbJméno As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents tbDate As ComponentFactory.Krypton.Toolkit.KryptonDateTimePicker
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents KryptonButton68 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonBorderEdge5 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonBorderEdge4 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonLabel42 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents ProgressBarControl1 As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents KryptonLabel45 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonGroup14 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonCheckBox1 As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents KryptonHeader12 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents KryptonLabel44 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+End Class

@@ -1,0 +1,61 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents KryptonLabel49 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonTrackBar1 As ComponentFactory.Krypton.Toolkit.KryptonTrackBar
+    Friend WithEvents KryptonLabel47 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel48 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents chStartup As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents KryptonLabel46 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel43 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonButton69 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents linkAutoRunError As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents KryptonGroup16 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonLabel54 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonButton70 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton71 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel53 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonBorderEdge9 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonButton72 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton73 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonRadioButton2 As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents rbVýchozí As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents KryptonLabel51 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel52 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblAktualPath As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbNewPath As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonHeader18 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents KryptonGroup18 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonBorderEdge8 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonButton74 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonColorButton1 As ComponentFactory.Krypton.Toolkit.KryptonColorButton
+    Friend WithEvents KryptonButton75 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton76 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton77 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonHeader14 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents KryptonBorderEdge6 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents rtbBox As rtbPrint.RichTextBoxPrintCtrl.RichTextBoxPrintCtrl
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents PageSetupDialog1 As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents timEnabledPriority As System.Windows.Forms.Timer
+    Friend WithEvents KryptonBorderEdge10 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonBorderEdge7 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonBorderEdge11 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents cbKategorieFiltr As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Friend WithEvents KryptonLabel26 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents cbKategoie As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Friend WithEvents panVolbaPozadí As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents PictureBoxLayout As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents lblVP04 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnVP00 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents lblVP02 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnVP02 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonBorderEdge17 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents lblVP03 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbUrlLayout As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents cbLayouts As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+
+End Class
