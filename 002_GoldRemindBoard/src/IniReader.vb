@@ -13,7 +13,7 @@ Namespace workIni
             cesta = path
         End Sub
 
-        Private Function Řádky() As List(Of String)
+        Private Function NačtiŘádky() As List(Of String)
             If Not File.Exists(cesta) Then Return New List(Of String)
             Return New List(Of String)(File.ReadAllLines(cesta, System.Text.Encoding.UTF8))
         End Function
@@ -42,7 +42,7 @@ Namespace workIni
         End Sub
 
         Public Function ReadString(ByVal section As String, ByVal key As String, ByVal defaultValue As String) As String
-            Dim řádky As List(Of String) = Řádky()
+            Dim řádky As List(Of String) = NačtiŘádky()
             Dim začátek, konec As Integer
             NajdiSekci(řádky, section, začátek, konec)
             For i As Integer = začátek + 1 To konec - 1
@@ -73,7 +73,7 @@ Namespace workIni
 
         ''' <summary>Zapíše klíč; soubor i sekci založí, když chybí.</summary>
         Public Sub Write(ByVal section As String, ByVal key As String, ByVal value As Object)
-            Dim řádky As List(Of String) = Řádky()
+            Dim řádky As List(Of String) = NačtiŘádky()
             Dim začátek, konec As Integer
             NajdiSekci(řádky, section, začátek, konec)
             Dim nový As String = key & "=" & Convert.ToString(value)
@@ -97,7 +97,7 @@ Namespace workIni
         End Sub
 
         Public Sub DeleteSection(ByVal section As String)
-            Dim řádky As List(Of String) = Řádky()
+            Dim řádky As List(Of String) = NačtiŘádky()
             Dim začátek, konec As Integer
             NajdiSekci(řádky, section, začátek, konec)
             If začátek < 0 Then Exit Sub
@@ -108,7 +108,7 @@ Namespace workIni
         ''' <summary>Názvy sekcí v pořadí souboru.</summary>
         Public Function GetSectionNames() As List(Of String)
             Dim názvy As New List(Of String)
-            For Each r As String In Řádky()
+            For Each r As String In NačtiŘádky()
                 Dim t As String = r.Trim()
                 If t.StartsWith("[") AndAlso t.EndsWith("]") Then názvy.Add(t.Substring(1, t.Length - 2).Trim())
             Next
