@@ -334,9 +334,14 @@ Namespace ComponentFactory.Krypton.Toolkit
             Return (StateCommon.Border.DrawBorders And side) = side
         End Function
 
-        ' The panel fills the group inside the drawn borders.
+        ' The panel fills the group inside the drawn borders (also while layout is suspended).
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            OnLayout(Nothing)
+        End Sub
+
         Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
-            MyBase.OnLayout(levent)
+            If levent IsNot Nothing Then MyBase.OnLayout(levent)
             Dim w As Integer = StateCommon.Border.Width
             Dim l As Integer = If(Has(PaletteDrawBorders.Left), w, 0)
             Dim t As Integer = If(Has(PaletteDrawBorders.Top), w, 0)

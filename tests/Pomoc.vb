@@ -1,0 +1,38 @@
+Imports System.Threading
+
+''' <summary>
+''' Společná příprava testů: programová složka je složka testů (odtud běží xunit konzole), data
+''' leží v dočasné složce, kterou set.ini určuje v [DataPath] pro uživatele.
+''' </summary>
+Public Class Pomoc
+    Public Shared ReadOnly Program As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
+    Public Shared Uživatel As String
+
+    ''' <summary>Nový set.ini a prázdná datová složka; vrátí datovou složku.</summary>
+    Public Shared Function Připrav(Optional ByVal setIni As String = "") As String
+        Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+        My.User.InitializeWithWindowsUser()
+        Uživatel = My.User.Name
+        Dim data As String = Path.Combine(Path.GetTempPath(), "grb-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(data)
+        File.WriteAllText(Path.Combine(Program, "set.ini"), "[DataPath]" & vbLf & Uživatel & "=" & data & vbLf & setIni)
+        Return data
+    End Function
+
+    Public Shared Sub Zapiš(ByVal složka As String, ByVal soubor As String, ByVal obsah As String)
+        File.WriteAllText(Path.Combine(složka, soubor), obsah)
+    End Sub
+
+    ''' <summary>Zpracovává zprávy okna po danou dobu (časovače, Shown).</summary>
+    Public Shared Sub Čekej(ByVal ms As Integer)
+        Dim konec As Date = Now.AddMilliseconds(ms)
+        Do While Now < konec
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
+    Public Shared Function Datum(ByVal dny As Integer) As String
+        Return CStr(Today.AddDays(dny))
+    End Function
+End Class
