@@ -32,6 +32,31 @@ Public Class Pomoc
         Loop
     End Sub
 
+    ''' <summary>
+    ''' Provede akci a zavře okna zpráv (MessageBox), která při ní vyskočí, jako by uživatel stiskl
+    ''' první tlačítko; vrátí jejich texty oddělené "|" ("" když žádné nebylo).
+    ''' </summary>
+    Public Shared Function Zprávy(ByVal akce As Action, Optional ByVal odpověď As DialogResult = DialogResult.OK) As String
+        Dim texty As New List(Of String)
+        Dim hlídač As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler hlídač.Tick,
+            Sub()
+                For Each okno As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If okno.GetType().Name = "MessageBoxForm" Then
+                        texty.Add(CStr(okno.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(okno)))
+                        okno.DialogResult = odpověď
+                    End If
+                Next
+            End Sub
+        hlídač.Start()
+        Try
+            akce()
+        Finally
+            hlídač.Stop()
+        End Try
+        Return String.Join("|", texty)
+    End Function
+
     Public Shared Function Datum(ByVal dny As Integer) As String
         Return CStr(Today.AddDays(dny))
     End Function
