@@ -91,9 +91,18 @@ Namespace workIni
                     řádky.Insert(konec, nový)
                 End If
             End If
-            Dim složka As String = Path.GetDirectoryName(cesta)
-            If složka <> "" Then Directory.CreateDirectory(složka)
-            File.WriteAllLines(cesta, řádky, New System.Text.UTF8Encoding(False))
+            Ulož(řádky)
+        End Sub
+
+        ''' <summary>Zápis, který se nepovede (soubor nelze zapsat), se tiše nestane; volající to pozná zpětným čtením.</summary>
+        Private Sub Ulož(ByVal řádky As List(Of String))
+            Try
+                Dim složka As String = Path.GetDirectoryName(cesta)
+                If složka <> "" Then Directory.CreateDirectory(složka)
+                File.WriteAllLines(cesta, řádky, New System.Text.UTF8Encoding(False))
+            Catch ex As IOException
+            Catch ex As UnauthorizedAccessException
+            End Try
         End Sub
 
         Public Sub DeleteSection(ByVal section As String)
@@ -102,7 +111,7 @@ Namespace workIni
             NajdiSekci(řádky, section, začátek, konec)
             If začátek < 0 Then Exit Sub
             řádky.RemoveRange(začátek, konec - začátek)
-            File.WriteAllLines(cesta, řádky, New System.Text.UTF8Encoding(False))
+            Ulož(řádky)
         End Sub
 
         ''' <summary>Názvy sekcí v pořadí souboru.</summary>
