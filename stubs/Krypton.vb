@@ -530,9 +530,21 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Sub
 
         Public ReadOnly Property ButtonSpecs As ButtonSpecCollection
+        ' The designer's font scaling is kept here and not handed to Form: Mono's fonts measure
+        ' wider than the designer's, and the programs size the window in fixed pixels.
+        Public Shadows Property AutoScaleMode As AutoScaleMode
         ' StateCommon.Back.Image is the form's background image.
         Public ReadOnly Property StateCommon As FormPaletteState
         Public Property AllowButtonSpecToolTips As Boolean
+
+        ' Mono raises Load again when it rebuilds the window (e.g. ShowInTaskbar changed on a
+        ' shown form); Windows raises it once.
+        Private _loaded As Boolean
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            If _loaded Then Return
+            _loaded = True
+            MyBase.OnLoad(e)
+        End Sub
 
         ' Places the button specs side by side at the top-right corner.
         Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
