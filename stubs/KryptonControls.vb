@@ -230,8 +230,20 @@ Namespace ComponentFactory.Krypton.Toolkit
         Inherits ListBox
     End Class
 
+    ' Mono's UpDownBase leaves ChangingText set when a set does not change the text, so the next
+    ' typed change is not taken as a user edit and never reaches Value; .NET clears it after each set.
     Public Class KryptonNumericUpDown
         Inherits NumericUpDown
+
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+                ChangingText = False
+            End Set
+        End Property
     End Class
 
     Public Class KryptonComboBox
@@ -259,8 +271,13 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property CalendarTodayText As String
     End Class
 
+    ' Keeps the designer's height (a WinForms track bar grows to 45 px and covers what is below).
     Public Class KryptonTrackBar
         Inherits TrackBar
+
+        Public Sub New()
+            AutoSize = False
+        End Sub
 
         Public Property BackStyle As PaletteBackStyle
         Public Property DrawBackground As Boolean
@@ -333,6 +350,22 @@ Namespace ComponentFactory.Krypton.Toolkit
         Private Function Has(side As PaletteDrawBorders) As Boolean
             Return (StateCommon.Border.DrawBorders And side) = side
         End Function
+
+        ' Mono unmaps a window sized to height 0 instead of resizing it, so a late X notice of the
+        ' previous size (WM_WINDOWPOSCHANGED) would put that size back; while code holds the
+        ' height at 0 such notices are ignored.
+        Private _zero As Boolean
+
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            _zero = False
+            MyBase.SetBoundsCore(x, y, width, height, specified)
+            _zero = (Me.Height = 0)
+        End Sub
+
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            If _zero AndAlso m.Msg = &H47 Then Return
+            MyBase.WndProc(m)
+        End Sub
 
         ' The panel fills the group inside the drawn borders (also while layout is suspended).
         Protected Overrides Sub OnSizeChanged(e As EventArgs)
