@@ -537,14 +537,27 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateCommon As FormPaletteState
         Public Property AllowButtonSpecToolTips As Boolean
 
-        ' Mono raises Load again when it rebuilds the window (e.g. ShowInTaskbar changed on a
-        ' shown form); Windows raises it once.
-        Private _loaded As Boolean
-        Protected Overrides Sub OnLoad(e As EventArgs)
-            If _loaded Then Return
-            _loaded = True
-            MyBase.OnLoad(e)
-        End Sub
+        ' Form.ShowInTaskbar makes Mono rebuild a shown window: Load runs again and the old window
+        ' lingers after Close. Here a shown window only gets its styles updated (no WS_EX_APPWINDOW
+        ' = Mono marks it to skip the taskbar).
+        Private _showInTaskbar As Boolean = True
+        Public Shadows Property ShowInTaskbar As Boolean
+            Get
+                Return _showInTaskbar
+            End Get
+            Set(value As Boolean)
+                _showInTaskbar = value
+                If IsHandleCreated Then UpdateStyles() Else MyBase.ShowInTaskbar = value
+            End Set
+        End Property
+
+        Protected Overrides ReadOnly Property CreateParams As CreateParams
+            Get
+                Dim cp As CreateParams = MyBase.CreateParams
+                If Not _showInTaskbar Then cp.ExStyle = cp.ExStyle And Not &H40000
+                Return cp
+            End Get
+        End Property
 
         ' Places the button specs side by side at the top-right corner.
         Protected Overrides Sub OnLayout(levent As LayoutEventArgs)

@@ -166,6 +166,7 @@ Partial Public Class Form1
 
 
         LoadLayout()
+        zápsiJumplistu()
 
     End Sub
 
@@ -179,7 +180,7 @@ Partial Public Class Form1
             ' An empty or missing Layout setting makes FromFile throw. The catch then clears all
             ' three background images and skips the cropping. Image.FromFile keeps the file locked
             ' while the image is alive.
-            StateCommon.Header.Back.Image = Image.FromFile(My.Application.Info.DirectoryPath + "\Layout\" + ini.ReadString("Settings", "Layout", ""))
+            StateCommon.Header.Back.Image = Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Layout", ini.ReadString("Settings", "Layout", "")))
 
         Catch ex As Exception
             StateCommon.Header.Back.Image = Nothing

@@ -342,7 +342,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ButtonSpecAny4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSpecAny4.Click
-        Process.Start(WebBrowser2.Url.ToString)
+        Try
+            Process.Start(WebBrowser2.Url.ToString)
+        Catch ex As Exception
+            KryptonMessageBox.Show("Nelze otevřít webovou stránku: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
