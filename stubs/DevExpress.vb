@@ -135,15 +135,17 @@ Namespace DevExpress.XtraEditors.Controls
             End Set
         End Property
 
+        ' Like the real control with AllowLooping False (its default): sliding stops at the last
+        ' and at the first image.
         Public Sub SlideNext()
             If Images.Count = 0 Then Return
-            _index = (_index + 1) Mod Images.Count
+            _index = Math.Min(_index + 1, Images.Count - 1)
             Invalidate()
         End Sub
 
         Public Sub SlidePrev()
             If Images.Count = 0 Then Return
-            _index = (_index - 1 + Images.Count) Mod Images.Count
+            _index = Math.Max(Math.Min(_index, Images.Count - 1) - 1, 0)
             Invalidate()
         End Sub
 
