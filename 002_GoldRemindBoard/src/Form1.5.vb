@@ -84,22 +84,22 @@ Partial Public Class Form1
             iniRemind.ReadString(lblDetailNázev.Text, "Category", Nothing)
         ElseIf XtraTabControl1.SelectedTabPageIndex = 2 Then
             Try
-                tbPrůhlednost.Value = ini.ReadInteger("GeneralGG", "Opac", 100)
+                KryptonTrackBar1.Value = ini.ReadInteger("GeneralGG", "Opac", 100)
             Catch ex As Exception
-                tbPrůhlednost.Value = 100
+                KryptonTrackBar1.Value = 100
             End Try
-            chbOnTop.Checked = ini.ReadString("GeneralGG", "OnTop", "False")
+            KryptonCheckBox1.Checked = ini.ReadString("GeneralGG", "OnTop", "False")
 
             Try
                 Dim theValue As String = CStr(My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).GetValue("Gold! RemindBoard", "nothing"))
                 If My.Computer.FileSystem.FileExists(theValue) Then
                     startFin = False
                     chStartup.Checked = True
-                    KryptonLabel2.Text = "True"
+                    KryptonLabel44.Text = "True"
                     startFin = True
                 Else
                     chStartup.Checked = False
-                    KryptonLabel2.Text = "False"
+                    KryptonLabel44.Text = "False"
                 End If
             Catch ex As Exception
 
