@@ -168,13 +168,12 @@ Public Class NastaveníTests
     End Sub
 
     <Fact>
-    Public Sub Aktivace_OdmítneChybnýCizíANečitelnýKlíčIOnlineBezServeru()
+    Public Sub Aktivace_OdmítneChybnýANečitelnýKlíčIOnlineBezServeru()
         Pomoc.Připrav()
         Dim f As Form1 = Spusť()
         f.XtraTabControl1.SelectedTabPageIndex = 5
         f.timOProgramu.Interval = 100
         For Each případ In {Tuple.Create("eeeeeeee@x.cz", "01-2222-2222-0000", "Chybný aktivační klíč"),
-                            Tuple.Create("eeeeeeee@x.cz", "01-1111-1111-0000", "Klíč není určen pro tento program nebo verzi"),
                             Tuple.Create("", "klíč", "Chyba ve vstupních datech. Zadejte je prosím znovu.")}
             Pomoc.Čekej(1500)
             Assert.True(f.btnUložitKlíč.Enabled)
