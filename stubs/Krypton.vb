@@ -410,7 +410,13 @@ Namespace ComponentFactory.Krypton.Toolkit
                 Checked = If(_checked = ButtonCheckState.CheckedNormal, ButtonCheckState.UncheckedNormal, ButtonCheckState.CheckedNormal)
             End If
             RaiseEvent Click(Me, e)
-            If KryptonContextMenu IsNot Nothing Then KryptonContextMenu.Strip.Show(Button, New Point(0, Button.Height))
+            If KryptonContextMenu Is Nothing Then Return
+            Dim strip As ContextMenuStrip = KryptonContextMenu.Strip
+            strip.Show(Button, New Point(0, Button.Height))
+            ' Kept on the screen as Windows does (Mono leaves it where asked, e.g. past the edge).
+            Dim area As Rectangle = Screen.FromControl(Button).WorkingArea
+            Dim y As Integer = If(strip.Bottom > area.Bottom, Button.PointToScreen(Point.Empty).Y - strip.Height, strip.Top)
+            strip.Location = New Point(Math.Max(area.Left, Math.Min(strip.Left, area.Right - strip.Width)), Math.Max(area.Top, y))
         End Sub
     End Class
 
@@ -559,7 +565,8 @@ Namespace ComponentFactory.Krypton.Toolkit
             End Get
         End Property
 
-        ' Places the button specs side by side at the top-right corner.
+        ' Places the button specs side by side at the top-right corner; they belong to the
+        ' caption, so a form without a border (and caption) shows none.
         Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
             MyBase.OnLayout(levent)
             If ButtonSpecs Is Nothing Then Return
@@ -568,6 +575,7 @@ Namespace ComponentFactory.Krypton.Toolkit
                 Dim b As Button = ButtonSpecs(i).Button
                 x -= b.Width
                 b.Location = New Point(x, 0)
+                b.Visible = FormBorderStyle <> FormBorderStyle.None
             Next
         End Sub
     End Class
