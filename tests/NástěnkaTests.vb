@@ -34,6 +34,7 @@ Public Class NástěnkaTests
                     Sekce("Týden", "Date=" & Pomoc.Datum(7), "Category=Práce") & Sekce("Později", "Date=" & Pomoc.Datum(8)))
         Dim f As Form1 = Okno()
         Assert.Equal("Včera,Dnes,Týden,Později", Názvy(f))
+        Assert.False(f.panNačítáníNení.Visible)
         For Each filtr In {"btnMilulé:Včera", "btnDnes:Dnes", "btnTýden:Dnes,Týden", "btnBudoucí:Týden,Později", "btnVše:Včera,Dnes,Týden,Později"}
             Obsluha(f, filtr.Split(":"c)(0) & "_Click")
             Assert.Equal(filtr.Split(":"c)(1), Názvy(f))
@@ -47,8 +48,16 @@ Public Class NástěnkaTests
         f.XtraTabControl1.SelectedTabPageIndex = 0
         Assert.Equal("Práce", f.cbKategorieFiltr.Text)
         Assert.Equal("Včera,Týden", Názvy(f))
+        ' Filtr, který nenechá nic, ukáže před prázdnou nástěnkou hlášení.
+        Obsluha(f, "btnDnes_Click")
+        Assert.Equal("", Názvy(f))
+        Assert.True(f.panNačítáníNení.Visible)
+        Assert.Equal("Žádné upomínky", f.KryptonLabel34.Text)
+        Assert.True(f.KryptonGroup6.Panel.Controls.GetChildIndex(f.panNačítáníNení) < f.KryptonGroup6.Panel.Controls.GetChildIndex(f.FlowLayoutPanel1))
         f.cbKategorieFiltr.Text = "Vše"
+        Obsluha(f, "btnVše_Click")
         Assert.Equal("Včera,Dnes,Týden,Později", Názvy(f))
+        Assert.False(f.panNačítáníNení.Visible)
         f.Close()
     End Sub
 

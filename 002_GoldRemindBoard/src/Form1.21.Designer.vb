@@ -364,8 +364,8 @@ Partial Class Form1
         'KryptonGroup6.Panel
         '
         Me.KryptonGroup6.Panel.Controls.Add(Me.cbKategorieFiltr)
-        Me.KryptonGroup6.Panel.Controls.Add(Me.FlowLayoutPanel1)
         Me.KryptonGroup6.Panel.Controls.Add(Me.panNačítáníNení)
+        Me.KryptonGroup6.Panel.Controls.Add(Me.FlowLayoutPanel1)
         Me.KryptonGroup6.Panel.Controls.Add(Me.KryptonHeader7)
         Me.KryptonGroup6.Size = New System.Drawing.Size(539, 417)
         Me.KryptonGroup6.TabIndex = 7

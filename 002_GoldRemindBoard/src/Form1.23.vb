@@ -47,6 +47,7 @@ Partial Public Class Form1
             End If
         Next
         panNačítáníNení.Visible = templistbox1.Items.Count = 0
+        If templistbox1.Items.Count = 0 Then KryptonLabel34.Text = "Žádné upomínky"
         panToday1.Visible = ini.ReadBoolean("General", "Sep", True) And templistbox1.Items.Count > 0
         Dim Pozice As Integer = 0
         If PředDneškem > 0 Then Pozice = FlowLayoutPanel1.Controls.GetChildIndex(Me.Controls.Find("RbPanel" & PředDneškem.ToString("00"), True)(0)) + 1
