@@ -133,7 +133,13 @@ Public Class RozšířeníTests
         File.Move(exe, exe & ".x")
         Try
             Dim f As Form1 = Nástěnka()
-            Assert.Equal("Nepodařilo se spustit hlavní program", Pomoc.Zprávy(Sub() Obsluha(f, "KryptonButton1_Click")))
+            ' Položky nabídky hlavičky, jak je klepnutí vyvolá.
+            Dim Položka = Function(p As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem) New Action(
+                Sub() CType(p.GetType().GetField("ClickEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(p), EventHandler)(p, EventArgs.Empty))
+            Assert.Equal("", Pomoc.Zprávy(Položka(f.cmiZítra)))
+            Assert.False(f.Visible)
+            f.Show()
+            Assert.Equal("Nepodařilo se spustit hlavní program", Pomoc.Zprávy(Položka(f.cmiHlavní)))
             Assert.False(f.Visible)
             Assert.True(f.Timer1.Enabled)
             Obsluha(f, "cmiUkončit_Click")

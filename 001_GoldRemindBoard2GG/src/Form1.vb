@@ -609,7 +609,7 @@ Public Class Form1
         Timer1.Enabled = True
     End Sub
 
-    Private Sub cmiHlavní_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmiHlavní.Click
+    Private Sub cmiHlavní_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Me.Hide()
             ' Minutes left until midnight. For example, 22:30 gives 1440 − 1320 − 30 = 90 minutes,
@@ -650,7 +650,7 @@ Public Class Form1
     ''' <summary>
     ''' Hides the board until midnight, then starts the main program.
     ''' </summary>
-    Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
+    Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click, cmiHlavní.Click
         cmiZítra_Click(Nothing, Nothing)
         Try
             Process.Start(My.Application.Info.DirectoryPath & "\Gold! RemindBoard.exe")
@@ -829,7 +829,7 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same action as cmiHlavní_Click: hide the board until midnight.
+    ''' Hides the board until midnight through cmiHlavní_Click; starts nothing.
     ''' </summary>
     Private Sub cmiZítra_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmiZítra.Click
         cmiHlavní_Click(Nothing, Nothing)
