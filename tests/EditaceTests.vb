@@ -18,10 +18,15 @@ Public Class EditaceTests
     <Fact>
     Public Sub NováUpomínkaSeUložíAUkážeNaNástěnce()
         Dim data As String = Pomoc.Připrav()
+        Pomoc.Zapiš(data, "data.ini", "[Nájem]" & vbLf & "Date=" & Pomoc.Datum(5) & vbLf & "Priority=Nízká" & vbLf)
         Dim f As Form1 = Editace()
         Assert.Equal("Zadejte název upomínky.", Pomoc.Zprávy(Sub() f.btnUložit.PerformClick()))
-        Assert.False(File.Exists(Path.Combine(data, "data.ini")))
-        f.tbEditNázev.Text = "Nájem"
+        Dim ini As New workIni.IniReader(Path.Combine(data, "data.ini"))
+        Assert.Equal({"Nájem"}, ini.GetSectionNames())
+        Dim Psaní = CType(GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f.tbEditNázev), TextBox)
+        Psaní.Text = "Nájem" ' jako psaní do pole (vnitřní TextBox v Mono): začátek nového názvu je název existující upomínky
+        Assert.Equal("-?-", f.tbeditvytvořeno.Text)
+        Psaní.Text = "Nájem garáž"
         f.tbEditPopis.Text = "Zaplatit"
         f.tbEditPlán.Value = Today.AddDays(2)
         f.tbEditPriorita.Text = "Vysoká"
@@ -30,15 +35,15 @@ Public Class EditaceTests
         f.cbKategoie.Text = "Domov"
         f.btnUložit.PerformClick()
         Assert.True(f.lblEditLast.Visible)
-        Dim ini As New workIni.IniReader(Path.Combine(data, "data.ini"))
         Assert.Equal({Pomoc.Datum(2), "Vysoká", "3", "1", "Domov", "Zaplatit", Pomoc.Datum(0)},
-                     {"Date", "Priority", "PeriodD", "PeriodM", "Category", "Description", "Created"}.Select(Function(k) ini.ReadString("Nájem", k, "")))
+                     {"Date", "Priority", "PeriodD", "PeriodM", "Category", "Description", "Created"}.Select(Function(k) ini.ReadString("Nájem garáž", k, "")))
+        Assert.Equal({Pomoc.Datum(5), "Nízká", ""}, {"Date", "Priority", "Description"}.Select(Function(k) ini.ReadString("Nájem", k, "")))
         Assert.Contains("Domov", f.cbKategoie.Items.Cast(Of String))
         f.XtraTabControl1.SelectedTabPageIndex = 0
         Pomoc.Čekej(300)
-        Assert.Equal("Nájem", f.RbNázev01.Text)
+        Assert.Equal("Nájem garáž", f.RbNázev01.Text)
         Assert.Contains("Domov", f.cbKategorieFiltr.Items.Cast(Of String))
-        f.lblDetailNázev.Text = "Nájem"
+        f.lblDetailNázev.Text = "Nájem garáž"
         Assert.Equal("Popis: Zaplatit", f.lblRbPopis.Text)
         Assert.StartsWith("Vytvořeno " & Pomoc.Datum(0), f.lblRbTextA01.Text)
         f.Close()

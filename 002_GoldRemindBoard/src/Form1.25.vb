@@ -11,15 +11,15 @@ Partial Public Class Form1
 #Region " Editace upomínky "
 
     ''' <summary>
-    ''' Existující název (zapsaný i vybraný ze seznamu) načte upomínku do polí; změněný název
-    ''' načtené upomínky ukáže volby Zachovat obě / Nahradit původní.
+    ''' Název vybraný ze seznamu (i nastavený tlačítkem Upravit) načte upomínku do polí, psaný
+    ''' název ne; změněný název načtené upomínky ukáže volby Zachovat obě / Nahradit původní.
     ''' </summary>
     Private Sub tbEditNázev_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbEditNázev.TextChanged, tbEditNázev.SelectedIndexChanged
         Dim Název As String = tbEditNázev.Text
         lblEditLast.Visible = False
         If Název = "" Then
             NačtenáUpomínka = ""
-        ElseIf Název <> NačtenáUpomínka And iniRemind.GetSectionNames.Contains(Název) Then
+        ElseIf Název <> NačtenáUpomínka And CStr(tbEditNázev.SelectedItem) = Název And iniRemind.GetSectionNames.Contains(Název) Then
             NačtenáUpomínka = Název
             tbEditPopis.Text = iniRemind.ReadString(Název, "Description", "")
             Try
