@@ -36,8 +36,20 @@ Namespace DevExpress.XtraTab
 
     Public Delegate Sub TabPageChangedEventHandler(sender As Object, e As TabPageChangedEventArgs)
 
+    ' A page shows the picture of the panel that holds its tab control, at the page's place.
     Public Class XtraTabPage
         Inherits TabPage
+
+        Protected Overrides Sub OnPaintBackground(e As PaintEventArgs)
+            MyBase.OnPaintBackground(e)
+            Dim panel As Control = If(Parent Is Nothing, Nothing, Parent.Parent)
+            If panel Is Nothing OrElse panel.BackgroundImage Is Nothing Then Return
+            Dim offset As Point = panel.PointToClient(PointToScreen(Point.Empty))
+            Using brush As New TextureBrush(panel.BackgroundImage)
+                brush.TranslateTransform(-offset.X, -offset.Y)
+                e.Graphics.FillRectangle(brush, ClientRectangle)
+            End Using
+        End Sub
     End Class
 
     Public Class XtraTabControl
