@@ -189,6 +189,16 @@ Public Class NástěnkaTests
         Assert.Equal("Svátek||" & Pomoc.Datum(5), f.lblHbTyp.Text & "|" & f.lblHbNarKolik.Text & "|" & f.lblHbPopis.Text)
         Obsluha(f, "HbImage02_Click")
         Assert.Equal(0, f.lblHbPan01.Height)
+        ' 29. únor: nejbližší 29. únor, v roce bez něj 1. březen.
+        Dim Příští As Date = Today
+        Do Until Příští.ToString("MMdd") = "0229" Or Příští.ToString("MMdd") = "0301" And Not Date.IsLeapYear(Příští.Year)
+            Příští = Příští.AddDays(1)
+        Loop
+        Pomoc.Zapiš(data, "dataS.ini", Sekce("SN_v2", "no0=02292000  N Přestupný"))
+        f.HolydayCreator(False)
+        Obsluha(f, "HbImage01_Click")
+        Assert.Equal("Přestupný|" & CStr(Příští) & "|" & (Příští.Year - 2000) & " let", f.HbNázev01.Text & "|" & f.lblHbPopis.Text & "|" & f.lblHbNarKolik.Text)
+        Assert.Contains(If(Příští = Today, "Dnešní", " " & (Příští - Today).Days & " "), f.HbZbývá01.Text & " ")
         f.Close()
     End Sub
 

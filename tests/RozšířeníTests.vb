@@ -72,6 +72,11 @@ Public Class RozšířeníTests
         Assert.Equal("Zítra", f.KryptonHeader7.Values.Heading)
         Assert.Equal("Včera", f.KryptonHeader8.Values.Heading)
         Assert.Matches("^narozeniny za 36[45] dnů$", f.KryptonHeader8.Values.Description)
+        ' 29. únor v roce, který ho nemá, připadne na 1. březen.
+        Pomoc.Zapiš(data, "dataS.ini", "[SN_v2]" & vbLf & "no0=02290000  N Přestupný" & vbLf)
+        Obsluha(f, "Timer1_Tick")
+        Assert.Equal("Přestupný", f.KryptonHeader7.Values.Heading)
+        Assert.Matches("^(narozeniny za \d+ dn|má dnes narozeniny)", f.KryptonHeader7.Values.Description)
         f.Close()
     End Sub
 

@@ -248,13 +248,13 @@ Public Class Form1
                 KryptonHeader7.Values.Description = ""
             End If
             Dim datum As Date
-            ' Builds "DD.MM" from the MMDD prefix. CDate reads it with the current culture's
-            ' day/month order and the current year.
-            datum = CDate(lbLoadSvátky.Items(kolosvatek).ToString.Substring(2, 2) & "." & lbLoadSvátky.Items(kolosvatek).ToString.Substring(0, 2))
-            tempdays = datum.DayOfYear - Today.DayOfYear
-            ' Dates already past this year wrap to next year. For example, today on day 360 and an
-            ' entry on day 5 give 5 − 360 + 365 = 10, shown as "za 10 dnů".
-            If tempdays < 0 Then tempdays += 365
+            ' Builds this year's date from the MMDD prefix. DateSerial rolls 29 February over to
+            ' 1 March in a year that has no 29 February.
+            datum = DateSerial(Today.Year, lbLoadSvátky.Items(kolosvatek).ToString.Substring(0, 2), lbLoadSvátky.Items(kolosvatek).ToString.Substring(2, 2))
+            tempdays = DateDiff(DateInterval.Day, Today, datum)
+            ' Dates already past this year wrap to the same day next year, counted in real days
+            ' (leap years included), e.g. 17 days from 15 December to 1 January.
+            If tempdays < 0 Then tempdays = DateDiff(DateInterval.Day, Today, DateSerial(Today.Year + 1, lbLoadSvátky.Items(kolosvatek).ToString.Substring(0, 2), lbLoadSvátky.Items(kolosvatek).ToString.Substring(2, 2)))
             ' Colour bands by days left: 0, 1–2, 3–6, 7–13, then 14 or more, paler the further
             ' away.
             If tempdays = 0 Then
@@ -308,9 +308,9 @@ Public Class Form1
             Else
                 KryptonHeader8.Values.Description = ""
             End If
-            tempdate = CDate(lbLoadSvátky.Items(kolosvatek).ToString.Substring(2, 2) & "." & lbLoadSvátky.Items(kolosvatek).ToString.Substring(0, 2))
-            tempdays = tempdate.DayOfYear - Today.DayOfYear
-            If tempdays < 0 Then tempdays += 365
+            tempdate = DateSerial(Today.Year, lbLoadSvátky.Items(kolosvatek).ToString.Substring(0, 2), lbLoadSvátky.Items(kolosvatek).ToString.Substring(2, 2))
+            tempdays = DateDiff(DateInterval.Day, Today, tempdate)
+            If tempdays < 0 Then tempdays = DateDiff(DateInterval.Day, Today, DateSerial(Today.Year + 1, lbLoadSvátky.Items(kolosvatek).ToString.Substring(0, 2), lbLoadSvátky.Items(kolosvatek).ToString.Substring(2, 2)))
             If tempdays = 0 Then
                 KryptonHeader8.StateCommon.Back.Color1 = Color.FromArgb(255, 100, 255)
             ElseIf tempdays < 3 Then
@@ -359,9 +359,9 @@ Public Class Form1
             Else
                 KryptonHeader9.Values.Description = ""
             End If
-            tempdate = CDate(lbLoadSvátky.Items(kolosvatek).ToString.Substring(2, 2) & "." & lbLoadSvátky.Items(kolosvatek).ToString.Substring(0, 2))
-            tempdays = tempdate.DayOfYear - Today.DayOfYear
-            If tempdays < 0 Then tempdays += 365
+            tempdate = DateSerial(Today.Year, lbLoadSvátky.Items(kolosvatek).ToString.Substring(0, 2), lbLoadSvátky.Items(kolosvatek).ToString.Substring(2, 2))
+            tempdays = DateDiff(DateInterval.Day, Today, tempdate)
+            If tempdays < 0 Then tempdays = DateDiff(DateInterval.Day, Today, DateSerial(Today.Year + 1, lbLoadSvátky.Items(kolosvatek).ToString.Substring(0, 2), lbLoadSvátky.Items(kolosvatek).ToString.Substring(2, 2)))
             If tempdays = 0 Then
                 KryptonHeader9.StateCommon.Back.Color1 = Color.FromArgb(255, 100, 255)
             ElseIf tempdays < 3 Then

@@ -509,8 +509,8 @@ Partial Public Class Form1
         If Záznam.Length < 12 Then Exit Sub
         Dim Typ As String = Záznam.Substring(10, 1)
         lblHbTyp.Text = If(Typ = "S", "Svátek", If(Typ = "N", "Narozeniny", "Ostatní"))
-        Dim Datum As Date = CDate(Záznam.Substring(2, 2) & "." & Záznam.Substring(0, 2) & "." & Today.Year)
-        If Datum < Today Then Datum = Datum.AddYears(1)
+        Dim Datum As Date = DateSerial(Today.Year, Záznam.Substring(0, 2), Záznam.Substring(2, 2))
+        If Datum < Today Then Datum = DateSerial(Today.Year + 1, Záznam.Substring(0, 2), Záznam.Substring(2, 2))
         lblHbPopis.Text = CStr(Datum)
         Dim Rok As String = Záznam.Substring(4, 4)
         If Typ = "N" And IsNumeric(Rok) And Rok <> "0000" Then

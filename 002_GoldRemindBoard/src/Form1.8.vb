@@ -184,10 +184,10 @@ Partial Public Class Form1
     Public Function ZbývajícíHolydayPočetDnů(ByVal DatumString As String, ByVal ZnačkaNSO As String) As String
         Dim dblDateSwitch As DateTime
         Dim intDaysLeft As Integer
-        dblDateSwitch = CDate(DatumString.Substring(2, 2) & "." & DatumString.Substring(0, 2) & "." & Now.Year)
-        intDaysLeft = dblDateSwitch.DayOfYear - Now.DayOfYear
+        dblDateSwitch = DateSerial(Now.Year, DatumString.Substring(0, 2), DatumString.Substring(2, 2))
+        intDaysLeft = DateDiff(DateInterval.Day, Today, dblDateSwitch)
         If intDaysLeft < 0 Then
-            intDaysLeft = intDaysLeft + 365
+            intDaysLeft = DateDiff(DateInterval.Day, Today, DateSerial(Now.Year + 1, DatumString.Substring(0, 2), DatumString.Substring(2, 2)))
         End If
         If intDaysLeft = 0 Then
             If ZnačkaNSO = "N" Then
