@@ -457,10 +457,10 @@ Public Class Form1
                 Exit Sub
             End If
             Try
-                ' If Date cannot be parsed, SectionDate keeps the value from the previous section,
-                ' or Date.MinValue for the first one.
+                ' A section whose Date cannot be parsed is left off the board.
                 SectionDate = CDate(iniRemind.ReadString(iniRemind.GetSectionNames()(zz), "Date", Nothing))
             Catch ex As Exception
+                Continue For
             End Try
 
             If SectionDate.Month < 10 Then
