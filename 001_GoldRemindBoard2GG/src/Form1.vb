@@ -648,12 +648,13 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Hides the board until midnight, then starts the main program.
+    ''' Hides the board until midnight, then starts the main program, its UAC variant when
+    ''' GeneralGG/UAC is True, as ButtonSpecAny6 does.
     ''' </summary>
     Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click, cmiHlavní.Click
         cmiZítra_Click(Nothing, Nothing)
         Try
-            Process.Start(My.Application.Info.DirectoryPath & "\Gold! RemindBoard.exe")
+            Process.Start(My.Application.Info.DirectoryPath & If(CBool(ini.ReadString("GeneralGG", "UAC", "False")), "\Gold! RemindBoard_UAC.exe", "\Gold! RemindBoard.exe"))
         Catch ex As Exception
             KryptonMessageBox.Show("Nepodařilo se spustit hlavní program", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
