@@ -137,6 +137,8 @@ Public Class NastaveníTests
         Pomoc.Čekej(1500)
         Assert.Equal("Kontrolu nelze dokončit", f.lblAktualizovat.Text)
         For Each případ In {Tuple.Create("353", "Novější verze uvolněna", True),
+                            Tuple.Create("352", "Program je aktuální", False),
+                            Tuple.Create("1000", "Novější verze uvolněna", True),
                             Tuple.Create("351", "Program je aktuální", False),
                             Tuple.Create("35300000000", "Kontrolu nelze dokončit", False)}
             ' Stav, do kterého okno uvede výběr záložky, a odpověď serveru.

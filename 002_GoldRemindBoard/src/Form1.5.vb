@@ -166,6 +166,7 @@ Partial Public Class Form1
                 netverze = LineInput(1)
                 FileClose(1)
             Catch ex As Exception
+                FileClose(1)
                 netverze = "0.01"
             End Try
 
@@ -241,12 +242,12 @@ Partial Public Class Form1
             btnAktualizovat.Text = "Kontrolu nelze dokončit"
         ElseIf netverze = "0.01" Then
             btnAktualizovat.Text = "Kontrolu nelze dokončit"
-        ElseIf netverze > pcverze Then
+        ElseIf Val(netverze) > Val(pcverze) Then
             Aktualizovat = 1
             SlideAktualizace.Images.Add(My.Resources.Gen_ko_2)
             SlideAktual_img.Images.Add(My.Resources.Gen_ko_2)
             btnAktualizovat.Text = "Novější verze uvolněna"
-        ElseIf netverze < pcverze Then
+        ElseIf Val(netverze) <= Val(pcverze) Then
             Aktualizovat = 0
             SlideAktualizace.Images.Add(My.Resources.Gen_ok_2)
             SlideAktual_img.Images.Add(My.Resources.Gen_ok_2)
