@@ -17,9 +17,10 @@ Partial Public Class Form1
         iniS = New workIni.IniReader(ini.ReadString("DataPath", My.User.Name, My.Application.Info.DirectoryPath & "\" & My.User.Name) & "\dataS.ini")
 
         Me.Location = New Point(ini.ReadInteger("General", "LocX", 150), ini.ReadInteger("General", "LocY", 150))
-        ' Only the top-left corner is checked against the working area. A window that is partly
-        ' off screen keeps its place, and one that is fully off screen moves to (0,0).
-        If Me.Location.X < 0 Or Me.Location.X > My.Computer.Screen.WorkingArea.Width Or Me.Location.Y < 0 Or Me.Location.Y > My.Computer.Screen.WorkingArea.Height Then
+        ' Only the top-left corner is checked against the working area of the screen it is on or
+        ' nearest to. A window that is partly off screen keeps its place, and one whose corner lies
+        ' on no screen moves to (0,0).
+        If Not Screen.FromPoint(Me.Location).WorkingArea.Contains(Me.Location) Then
             Me.Location = New Point(0, 0)
         End If
         Me.Size = New Size(ini.ReadInteger("General", "SizX", Me.Size.Width), ini.ReadInteger("General", "SizY", Me.Size.Height))
