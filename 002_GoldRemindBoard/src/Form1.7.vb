@@ -219,8 +219,7 @@ Partial Public Class Form1
 
     Private Sub brnAktualizovat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAktualizovat.Click
         Try
-            Dim vb As New WebBrowser
-            vb.Url = New Uri("http://notes-author.example/download/grb.exe")
+            Process.Start("http://notes-author.example/download/grb.exe")
         Catch ex As Exception
             KryptonMessageBox.Show("Chyba: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -313,7 +312,7 @@ Partial Public Class Form1
             MYjumplist.AddCustomCategories(appKategory)
 
             Dim appKategoryOnline As New JumpListCustomCategory("Online")
-            appKategoryOnline.AddJumpListItems(New JumpListLink("http:\\notes-author.example", "Navštívit web programu"))
+            appKategoryOnline.AddJumpListItems(New JumpListLink("http://notes-author.example", "Navštívit web programu"))
             MYjumplist.AddCustomCategories(appKategoryOnline)
 
             ' Save this list to the system.
