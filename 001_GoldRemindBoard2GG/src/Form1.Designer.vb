@@ -47,7 +47,7 @@ Partial Class Form1
         Me.cmi1hodina = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
         Me.cmi2Hodiny = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
         Me.cmi4hodiny = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
-        Me.smi6hodin = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
+        Me.cmi6hodin = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
         Me.cmi12hodin = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
         Me.cmiZítra = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
         Me.KryptonContextMenuHeading3 = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuHeading()
@@ -256,7 +256,7 @@ Partial Class Form1
         '
         'KryptonContextMenuItems2
         '
-        Me.KryptonContextMenuItems2.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.cmi30minut, Me.cmi1hodina, Me.cmi2Hodiny, Me.cmi4hodiny, Me.smi6hodin, Me.cmi12hodin, Me.cmiZítra})
+        Me.KryptonContextMenuItems2.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.cmi30minut, Me.cmi1hodina, Me.cmi2Hodiny, Me.cmi4hodiny, Me.cmi6hodin, Me.cmi12hodin, Me.cmiZítra})
         '
         'cmi30minut
         '
@@ -274,9 +274,9 @@ Partial Class Form1
         '
         Me.cmi4hodiny.Text = "za 4 hodiny"
         '
-        'smi6hodin
+        'cmi6hodin
         '
-        Me.smi6hodin.Text = "za 6 hodin"
+        Me.cmi6hodin.Text = "za 6 hodin"
         '
         'cmi12hodin
         '
@@ -787,7 +787,7 @@ Partial Class Form1
     Friend WithEvents cmi1hodina As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
     Friend WithEvents cmi2Hodiny As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
     Friend WithEvents cmi4hodiny As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
-    Friend WithEvents smi6hodin As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents cmi6hodin As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
     Friend WithEvents KryptonContextMenuHeading3 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuHeading
     Friend WithEvents KryptonContextMenuItems3 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItems
     Friend WithEvents cmiHlavní As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem

@@ -9,8 +9,7 @@ Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 #Region "Proměnné"
     Dim tempdate As Date
-    Dim filesize As Date
-    Dim zobrazeno As Integer
+    Dim změnaDat As Date
     Dim iniRemind As New workIni.IniReader(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\data.ini")
     Public ini As New workIni.IniReader(My.Application.Info.DirectoryPath & "\set.ini")
     Dim iniS As New workIni.IniReader(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\dataS.ini")
@@ -193,7 +192,6 @@ Public Class Form1
     ''' </summary>
     Sub LoadSvátky()
         Dim kolosvatek As Integer
-        Dim LB As New ListBox
         Dim dendnes As String = Today.Month
         If dendnes < 10 Then
             dendnes = "0" & Today.Month
@@ -210,9 +208,9 @@ Public Class Form1
         lbLoadSvátky.Items.Add(dendnes)
         ' Entries are read from keys no0, no1, ... in section SN_v2 until the first missing key,
         ' so a gap in the numbering hides every later entry. At most 1000 entries are read.
-        For xsd = 0 To 999
+        For i = 0 To 999
             Try
-                Dim štítek As String = iniS.ReadString("SN_v2", "no" & xsd, "EscapeFromThis")
+                Dim štítek As String = iniS.ReadString("SN_v2", "no" & i, "EscapeFromThis")
                 If štítek = "EscapeFromThis" Then Exit For
                 lbLoadSvátky.Items.Add(štítek)
             Catch ex As Exception
@@ -436,7 +434,7 @@ Public Class Form1
         tempdate = Date.Today
         ' This reads the last write time of data.ini in the folder beside the program, not in the
         ' DataPath location.
-        filesize = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\data.ini").LastWriteTime
+        změnaDat = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\data.ini").LastWriteTime
         Try
             Dim wb As New WebBrowser
             wb.Navigate("http://reminders.example/appRun/GRB GG.html")
@@ -486,11 +484,11 @@ Public Class Form1
         End If
         ' Tomorrow's day number for the cut-off key. It is padded like the entries so it sorts
         ' among them by date.
-        Dim tmp As String = Now.Day + 1
-        If tmp < 10 Then
-            TempDatePole(1) = "0" & tmp
+        Dim zítra As String = Now.Day + 1
+        If zítra < 10 Then
+            TempDatePole(1) = "0" & zítra
         Else
-            TempDatePole(1) = tmp
+            TempDatePole(1) = zítra
         End If
         TempDatePole(0) = Now.Year & TempDatePole(0) & TempDatePole(1)
         templistbox1.Items.Add(TempDatePole(0))
@@ -616,9 +614,9 @@ Public Class Form1
             ' which is 5,400,000 ms. Seconds are ignored, so the board returns within the first
             ' minute after midnight. The largest value, 86,400,000 ms at 0:00, fits the Integer
             ' interval.
-            Dim calt As ULong = 1440 - Now.Hour * 60 - Now.Minute
-            calt = calt * 60000
-            Timer1.Interval = calt
+            Dim doPůlnoci As ULong = 1440 - Now.Hour * 60 - Now.Minute
+            doPůlnoci = doPůlnoci * 60000
+            Timer1.Interval = doPůlnoci
             Timer1.Enabled = True
         Catch ex As Exception
             KryptonMessageBox.Show("Vyskytl se problém při spouštění hlavního programu: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -636,7 +634,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub smi6hodin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smi6hodin.Click
+    Private Sub cmi6hodin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmi6hodin.Click
         Me.Hide()
         Timer1.Interval = 21600000
         Timer1.Enabled = True
@@ -690,8 +688,8 @@ Public Class Form1
         tempdatecontrol.Value = tempdate
         ' Days are added before months. The 31st plus 0 days and 1 month lands on the last day of
         ' a shorter next month.
-        tempdate = tempdate.AddDays(CInt(iniRemind.ReadInteger(KryptonHeader1.Text, "PeriodD", 0)))
-        tempdate = tempdate.AddMonths(CInt(iniRemind.ReadInteger(KryptonHeader1.Text, "PeriodM", 0)))
+        tempdate = tempdate.AddDays(iniRemind.ReadInteger(KryptonHeader1.Text, "PeriodD", 0))
+        tempdate = tempdate.AddMonths(iniRemind.ReadInteger(KryptonHeader1.Text, "PeriodM", 0))
         tempdatecontrol.Value = tempdate
         ' The new date is stored as the picker value converted by CStr, so it is in the current
         ' culture's format, which CDate above reads back.
@@ -716,8 +714,8 @@ Public Class Form1
         Dim tempdate As Date
         tempdate = CDate(iniRemind.ReadString(KryptonHeader2.Text, "Date", ""))
         tempdatecontrol.Value = tempdate
-        tempdate = tempdate.AddDays(CInt(iniRemind.ReadInteger(KryptonHeader2.Text, "PeriodD", 0)))
-        tempdate = tempdate.AddMonths(CInt(iniRemind.ReadInteger(KryptonHeader2.Text, "PeriodM", 0)))
+        tempdate = tempdate.AddDays(iniRemind.ReadInteger(KryptonHeader2.Text, "PeriodD", 0))
+        tempdate = tempdate.AddMonths(iniRemind.ReadInteger(KryptonHeader2.Text, "PeriodM", 0))
         tempdatecontrol.Value = tempdate
         iniRemind.Write(KryptonHeader2.Text, "Date", CStr(tempdatecontrol.Value))
         Timer1.Interval = 500
@@ -749,8 +747,8 @@ Public Class Form1
         Dim tempdate As Date
         tempdate = CDate(iniRemind.ReadString(KryptonHeader3.Text, "Date", ""))
         tempdatecontrol.Value = tempdate
-        tempdate = tempdate.AddDays(CInt(iniRemind.ReadInteger(KryptonHeader3.Text, "PeriodD", 0)))
-        tempdate = tempdate.AddMonths(CInt(iniRemind.ReadInteger(KryptonHeader3.Text, "PeriodM", 0)))
+        tempdate = tempdate.AddDays(iniRemind.ReadInteger(KryptonHeader3.Text, "PeriodD", 0))
+        tempdate = tempdate.AddMonths(iniRemind.ReadInteger(KryptonHeader3.Text, "PeriodM", 0))
         tempdatecontrol.Value = tempdate
         iniRemind.Write(KryptonHeader3.Text, "Date", CStr(tempdatecontrol.Value))
         Timer1.Interval = 500
@@ -773,8 +771,8 @@ Public Class Form1
         Dim tempdate As Date
         tempdate = CDate(iniRemind.ReadString(KryptonHeader4.Text, "Date", ""))
         tempdatecontrol.Value = tempdate
-        tempdate = tempdate.AddDays(CInt(iniRemind.ReadInteger(KryptonHeader4.Text, "PeriodD", 0)))
-        tempdate = tempdate.AddMonths(CInt(iniRemind.ReadInteger(KryptonHeader4.Text, "PeriodM", 0)))
+        tempdate = tempdate.AddDays(iniRemind.ReadInteger(KryptonHeader4.Text, "PeriodD", 0))
+        tempdate = tempdate.AddMonths(iniRemind.ReadInteger(KryptonHeader4.Text, "PeriodM", 0))
         tempdatecontrol.Value = tempdate
         iniRemind.Write(KryptonHeader4.Text, "Date", CStr(tempdatecontrol.Value))
         Timer1.Interval = 500
@@ -813,8 +811,8 @@ Public Class Form1
         Dim tempdate As Date
         tempdate = CDate(iniRemind.ReadString(KryptonHeader5.Text, "Date", ""))
         tempdatecontrol.Value = tempdate
-        tempdate = tempdate.AddDays(CInt(iniRemind.ReadInteger(KryptonHeader5.Text, "PeriodD", 0)))
-        tempdate = tempdate.AddMonths(CInt(iniRemind.ReadInteger(KryptonHeader5.Text, "PeriodM", 0)))
+        tempdate = tempdate.AddDays(iniRemind.ReadInteger(KryptonHeader5.Text, "PeriodD", 0))
+        tempdate = tempdate.AddMonths(iniRemind.ReadInteger(KryptonHeader5.Text, "PeriodM", 0))
         tempdatecontrol.Value = tempdate
         iniRemind.Write(KryptonHeader5.Text, "Date", CStr(tempdatecontrol.Value))
         Timer1.Interval = 500
