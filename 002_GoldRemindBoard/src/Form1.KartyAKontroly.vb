@@ -9,6 +9,7 @@ Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.Utils
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraBars
+Imports DevExpress.XtraTab
 
 Partial Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
