@@ -32,13 +32,13 @@ Public Class EditaceTests
         f.tbEditPriorita.Text = "Vysoká"
         f.numPerDen.Controls.OfType(Of TextBox).First().Text = "3" ' jako psaní do pole
         f.numPerMon.Value = 1
-        f.cbKategoie.Text = "Domov"
+        f.cbKategorie.Text = "Domov"
         f.btnUložit.PerformClick()
         Assert.True(f.lblEditLast.Visible)
         Assert.Equal({Pomoc.Datum(2), "Vysoká", "3", "1", "Domov", "Zaplatit", Pomoc.Datum(0)},
                      {"Date", "Priority", "PeriodD", "PeriodM", "Category", "Description", "Created"}.Select(Function(k) ini.ReadString("Nájem garáž", k, "")))
         Assert.Equal({Pomoc.Datum(5), "Nízká", ""}, {"Date", "Priority", "Description"}.Select(Function(k) ini.ReadString("Nájem", k, "")))
-        Assert.Contains("Domov", f.cbKategoie.Items.Cast(Of String))
+        Assert.Contains("Domov", f.cbKategorie.Items.Cast(Of String))
         f.XtraTabControl1.SelectedTabPageIndex = 0
         Pomoc.Čekej(300)
         Assert.Equal("Nájem garáž", f.RbNázev01.Text)

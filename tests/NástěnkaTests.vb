@@ -35,12 +35,12 @@ Public Class NástěnkaTests
         Dim f As Form1 = Okno()
         Assert.Equal("Včera,Dnes,Týden,Později", Názvy(f))
         Assert.False(f.panNačítáníNení.Visible)
-        For Each filtr In {"btnMilulé:Včera", "btnDnes:Dnes", "btnTýden:Dnes,Týden", "btnBudoucí:Týden,Později", "btnVše:Včera,Dnes,Týden,Později"}
+        For Each filtr In {"btnMinulé:Včera", "btnDnes:Dnes", "btnTýden:Dnes,Týden", "btnBudoucí:Týden,Později", "btnVše:Včera,Dnes,Týden,Později"}
             Obsluha(f, filtr.Split(":"c)(0) & "_Click")
             Assert.Equal(filtr.Split(":"c)(1), Názvy(f))
         Next
         Assert.Equal(ComponentFactory.Krypton.Toolkit.ButtonCheckState.UncheckedNormal, f.btnVše.Checked)
-        Assert.Equal(ComponentFactory.Krypton.Toolkit.ButtonCheckState.CheckedNormal, f.btnMilulé.Checked)
+        Assert.Equal(ComponentFactory.Krypton.Toolkit.ButtonCheckState.CheckedNormal, f.btnMinulé.Checked)
         f.cbKategorieFiltr.Text = "Práce"
         Assert.Equal("Včera,Týden", Názvy(f))
         ' Návrat na kartu 0 znovu načte kategorie a výběr i filtr podrží.

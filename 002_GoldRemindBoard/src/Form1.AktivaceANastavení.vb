@@ -217,7 +217,7 @@ Partial Public Class Form1
         timOProgramu.Enabled = True
     End Sub
 
-    Private Sub brnAktualizovat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAktualizovat.Click
+    Private Sub btnAktualizovat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAktualizovat.Click
         Try
             Process.Start("http://notes-author.example/download/grb.exe")
         Catch ex As Exception
@@ -226,7 +226,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub KryptonButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
+    Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
         Try
             Process.Start("http://notes-author.example/Kontakt.html")
         Catch ex As Exception
@@ -273,7 +273,7 @@ Partial Public Class Form1
                                "Tato změna se projeví při příštím startu programu.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
-    Public Sub zápsiJumplistu()
+    Public Sub zápisJumplistu()
         Try
             MYjumplist = JumpList.CreateJumpList
             MYjumplist.ClearAllUserTasks()

@@ -39,7 +39,7 @@ Partial Class Form1
     Friend WithEvents KryptonLabel32 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents KryptonGroup10 As ComponentFactory.Krypton.Toolkit.KryptonGroup
     Friend WithEvents KryptonGroup9 As ComponentFactory.Krypton.Toolkit.KryptonGroup
-    Friend WithEvents btnMilulé As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents btnMinulé As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
     Friend WithEvents btnDnes As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
     Friend WithEvents btnTýden As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
     Friend WithEvents btnBudoucí As ComponentFactory.Krypton.Toolkit.ButtonSpecAny

@@ -46,7 +46,7 @@ Partial Class Form1
     Friend WithEvents KryptonBorderEdge11 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
     Friend WithEvents cbKategorieFiltr As ComponentFactory.Krypton.Toolkit.KryptonComboBox
     Friend WithEvents KryptonLabel26 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents cbKategoie As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Friend WithEvents cbKategorie As ComponentFactory.Krypton.Toolkit.KryptonComboBox
     Friend WithEvents panVolbaPozadí As ComponentFactory.Krypton.Toolkit.KryptonGroup
     Friend WithEvents PictureBoxLayout As ComponentFactory.Krypton.Toolkit.KryptonPanel
     Friend WithEvents lblVP04 As ComponentFactory.Krypton.Toolkit.KryptonLabel

@@ -272,7 +272,7 @@ Partial Public Class Form1
             ' Today minus the reminder date is negated so that future dates count up. For a date
             ' three days ahead, TotalDays is -3 and the result is 3, giving "Zbývají 3 dny". The
             ' implicit Integer conversion rounds fractional days instead of truncating them.
-            Dim RozdilDnu As Integer = (CasovyRozdil.TotalDays - 0) * -1
+            Dim RozdilDnu As Integer = CasovyRozdil.TotalDays * -1
             Výstup = RozdilDnu
         Catch ex As Exception
             Exit Function

@@ -683,7 +683,7 @@ Partial Class Form1
         '
         'KryptonHeader7
         '
-        Me.KryptonHeader7.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecAny() {Me.btnMilulé, Me.btnDnes, Me.btnTýden, Me.btnBudoucí, Me.btnVše})
+        Me.KryptonHeader7.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecAny() {Me.btnMinulé, Me.btnDnes, Me.btnTýden, Me.btnBudoucí, Me.btnVše})
         Me.KryptonHeader7.Dock = System.Windows.Forms.DockStyle.Top
         Me.KryptonHeader7.Location = New System.Drawing.Point(0, 0)
         Me.KryptonHeader7.Name = "KryptonHeader7"
@@ -694,11 +694,11 @@ Partial Class Form1
         Me.KryptonHeader7.Values.Heading = "Seznam upomínek"
         Me.KryptonHeader7.Values.Image = Nothing
         '
-        'btnMilulé
+        'btnMinulé
         '
-        Me.btnMilulé.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.CheckedNormal
-        Me.btnMilulé.Text = "Minulé"
-        Me.btnMilulé.UniqueName = "5F8FDC00EB724E6895BED298795146D4"
+        Me.btnMinulé.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.CheckedNormal
+        Me.btnMinulé.Text = "Minulé"
+        Me.btnMinulé.UniqueName = "5F8FDC00EB724E6895BED298795146D4"
         '
         'btnDnes
         '

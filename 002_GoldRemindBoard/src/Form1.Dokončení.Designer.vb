@@ -301,7 +301,7 @@ Partial Class Form1
         CType(Me.KryptonGroup7, System.ComponentModel.ISupportInitialize).EndInit()
         Me.KryptonGroup7.ResumeLayout(False)
         CType(Me.tbEditNázev, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.cbKategoie, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cbKategorie, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tbEditPriorita, System.ComponentModel.ISupportInitialize).EndInit()
         Me.XtraTabPage3.ResumeLayout(False)
         CType(Me.KryptonGroup18.Panel, System.ComponentModel.ISupportInitialize).EndInit()

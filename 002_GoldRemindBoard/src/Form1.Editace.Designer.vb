@@ -137,7 +137,7 @@ Partial Class Form1
         Me.KryptonGroup7.Name = "KryptonGroup7"
         Me.KryptonGroup7.Panel.Controls.Add(Me.tbEditNázev)
         Me.KryptonGroup7.Panel.Controls.Add(Me.KryptonLabel26)
-        Me.KryptonGroup7.Panel.Controls.Add(Me.cbKategoie)
+        Me.KryptonGroup7.Panel.Controls.Add(Me.cbKategorie)
         Me.KryptonGroup7.Panel.Controls.Add(Me.KryptonLabel21)
         Me.KryptonGroup7.Panel.Controls.Add(Me.KryptonBorderEdge2)
         Me.KryptonGroup7.Panel.Controls.Add(Me.btnUložit)
@@ -188,15 +188,15 @@ Partial Class Form1
         Me.KryptonLabel26.TabIndex = 56
         Me.KryptonLabel26.Values.Text = "Kategorie:"
         '
-        'cbKategoie
+        'cbKategorie
         '
-        Me.cbKategoie.AutoCompleteCustomSource.AddRange(New String() {"vše", "jedna", "dva", "tři"})
-        Me.cbKategoie.DropDownWidth = 117
-        Me.cbKategoie.Items.AddRange(New Object() {"Vše"})
-        Me.cbKategoie.Location = New System.Drawing.Point(249, 167)
-        Me.cbKategoie.Name = "cbKategoie"
-        Me.cbKategoie.Size = New System.Drawing.Size(100, 21)
-        Me.cbKategoie.TabIndex = 55
+        Me.cbKategorie.AutoCompleteCustomSource.AddRange(New String() {"vše", "jedna", "dva", "tři"})
+        Me.cbKategorie.DropDownWidth = 117
+        Me.cbKategorie.Items.AddRange(New Object() {"Vše"})
+        Me.cbKategorie.Location = New System.Drawing.Point(249, 167)
+        Me.cbKategorie.Name = "cbKategorie"
+        Me.cbKategorie.Size = New System.Drawing.Size(100, 21)
+        Me.cbKategorie.TabIndex = 55
         '
         'KryptonLabel21
         '

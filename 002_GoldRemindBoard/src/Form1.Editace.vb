@@ -29,7 +29,7 @@ Partial Public Class Form1
             tbEditPriorita.Text = iniRemind.ReadString(Název, "Priority", "Nezadáno")
             numPerDen.Value = iniRemind.ReadInteger(Název, "PeriodD", 0)
             numPerMon.Value = iniRemind.ReadInteger(Název, "PeriodM", 0)
-            cbKategoie.Text = iniRemind.ReadString(Název, "Category", "")
+            cbKategorie.Text = iniRemind.ReadString(Název, "Category", "")
             tbeditvytvořeno.Text = iniRemind.ReadString(Název, "Created", "-?-")
         End If
         btnNahradit.Visible = NačtenáUpomínka <> "" And Název <> NačtenáUpomínka
@@ -57,7 +57,7 @@ Partial Public Class Form1
             If Průběh <> "" Then iniRemind.Write(Název, "Progress", Průběh)
             iniRemind.DeleteSection(Původní)
         End If
-        Dim Kategorie As String = cbKategoie.Text
+        Dim Kategorie As String = cbKategorie.Text
         iniRemind.Write(Název, "Date", CStr(tbEditPlán.Value.Date))
         iniRemind.Write(Název, "Priority", tbEditPriorita.Text)
         iniRemind.Write(Název, "PeriodD", numPerDen.Value)
@@ -72,7 +72,7 @@ Partial Public Class Form1
         tbEditNázev.Text = Název
         btnNahradit.Visible = False
         LoadCategories()
-        cbKategoie.Text = Kategorie
+        cbKategorie.Text = Kategorie
         lblEditLast.Text = "Uloženo"
         lblEditLast.Visible = True
     End Sub

@@ -92,8 +92,8 @@ Partial Public Class Form1
             KryptonCheckBox1.Checked = ini.ReadString("GeneralGG", "OnTop", "False")
 
             Try
-                Dim theValue As String = CStr(My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).GetValue("Gold! RemindBoard", "nothing"))
-                If My.Computer.FileSystem.FileExists(theValue) Then
+                Dim CestaAutoRun As String = CStr(My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).GetValue("Gold! RemindBoard", "nothing"))
+                If My.Computer.FileSystem.FileExists(CestaAutoRun) Then
                     startFin = False
                     chStartup.Checked = True
                     KryptonLabel44.Text = "True"
@@ -127,20 +127,20 @@ Partial Public Class Form1
     End Sub
 
     Public Sub LoadCategories()
-        Dim temp1 As String = cbKategorieFiltr.Text
+        Dim VybranýFiltr As String = cbKategorieFiltr.Text
         cbKategorieFiltr.Items.Clear()
-        cbKategoie.Items.Clear()
+        cbKategorie.Items.Clear()
         Dim tempIni As New IniReader(My.Application.Info.DirectoryPath & "\kat.temp")
         For i As Long = 0 To iniRemind.GetSectionNames.Count - 1 Step 1
             tempIni.Write(iniRemind.ReadString(iniRemind.GetSectionNames(i), "Category", "nq47"), "cat", "add")
         Next
-        cbKategoie.Sorted = True
+        cbKategorie.Sorted = True
         cbKategorieFiltr.Sorted = True
         For i As Long = 0 To tempIni.GetSectionNames.Count - 1 Step 1
-            cbKategoie.Items.Add(tempIni.GetSectionNames(i))
+            cbKategorie.Items.Add(tempIni.GetSectionNames(i))
             cbKategorieFiltr.Items.Add(tempIni.GetSectionNames(i))
         Next
-        cbKategoie.Sorted = False
+        cbKategorie.Sorted = False
         cbKategorieFiltr.Sorted = False
         cbKategorieFiltr.Items.Add("Vše")
         Try
@@ -149,7 +149,7 @@ Partial Public Class Form1
 
         End Try
         startFin = False
-        cbKategorieFiltr.Text = temp1
+        cbKategorieFiltr.Text = VybranýFiltr
         startFin = True
     End Sub
 
@@ -259,7 +259,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timAktualizace.Tick
+    Private Sub timAktualizace_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timAktualizace.Tick
         Try
             timAktualizace.Enabled = False
             bgwAktualizace.RunWorkerAsync()

@@ -256,7 +256,7 @@ Partial Class Form1
         Me.KryptonGroup7.Panel.SuspendLayout()
         Me.KryptonGroup7.SuspendLayout()
         CType(Me.tbEditNázev, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.cbKategoie, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cbKategorie, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tbEditPriorita, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.XtraTabPage3.SuspendLayout()
         CType(Me.KryptonGroup18, System.ComponentModel.ISupportInitialize).BeginInit()

@@ -50,7 +50,7 @@ Partial Public Class Form1
     ''' </summary>
     Sub FiltrUpomínek(ByVal Filtr As String, ByVal Tlačítko As ButtonSpecAny)
         RemindTypFiltru = Filtr
-        btnMilulé.Checked = ButtonCheckState.CheckedNormal
+        btnMinulé.Checked = ButtonCheckState.CheckedNormal
         btnDnes.Checked = ButtonCheckState.CheckedNormal
         btnTýden.Checked = ButtonCheckState.CheckedNormal
         btnBudoucí.Checked = ButtonCheckState.CheckedNormal
@@ -59,8 +59,8 @@ Partial Public Class Form1
         ObnovaNástěnky()
     End Sub
 
-    Private Sub btnMilulé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMilulé.Click
-        FiltrUpomínek("Minulé", btnMilulé)
+    Private Sub btnMinulé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMinulé.Click
+        FiltrUpomínek("Minulé", btnMinulé)
     End Sub
 
     Private Sub btnDnes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDnes.Click

@@ -167,7 +167,7 @@ Partial Public Class Form1
 
 
         LoadLayout()
-        zápsiJumplistu()
+        zápisJumplistu()
 
     End Sub
 
@@ -302,7 +302,7 @@ Partial Public Class Form1
         panStavProgramu.Visible = False
     End Sub
 
-    Private Sub KryptonButton1_Click(sender As System.Object, e As System.EventArgs) Handles btnVyřešit.Click
+    Private Sub btnVyřešit_Click(sender As System.Object, e As System.EventArgs) Handles btnVyřešit.Click
         panStavProgramu.Visible = False
         ' The tab index is zero-based, so 5 selects the sixth page.
         XtraTabControl1.SelectedTabPageIndex = 5

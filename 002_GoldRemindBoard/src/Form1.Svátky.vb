@@ -38,16 +38,16 @@ Partial Public Class Form1
 
         lbSvátkyLoad.Items.Add(Dnes)
 
-        Dim c As String
+        Dim Záznam As String
 
         i = 0
         Do Until i > 999 '--nagies získat všechny svátky--
             Try
-                c = iniS.ReadString("SN_v2", "no" & i, "EscapeFromThis")
-                If c = "EscapeFromThis" Then
+                Záznam = iniS.ReadString("SN_v2", "no" & i, "EscapeFromThis")
+                If Záznam = "EscapeFromThis" Then
                     Exit Do
                 End If
-                lbSvátkyLoad.Items.Add(c)
+                lbSvátkyLoad.Items.Add(Záznam)
 
             Catch ex As Exception
             End Try
@@ -182,10 +182,10 @@ Partial Public Class Form1
     End Sub
 
     Public Function ZbývajícíHolydayPočetDnů(ByVal DatumString As String, ByVal ZnačkaNSO As String) As String
-        Dim dblDateSwitch As DateTime
+        Dim HolydayDatum As DateTime
         Dim intDaysLeft As Integer
-        dblDateSwitch = DateSerial(Now.Year, DatumString.Substring(0, 2), DatumString.Substring(2, 2))
-        intDaysLeft = DateDiff(DateInterval.Day, Today, dblDateSwitch)
+        HolydayDatum = DateSerial(Now.Year, DatumString.Substring(0, 2), DatumString.Substring(2, 2))
+        intDaysLeft = DateDiff(DateInterval.Day, Today, HolydayDatum)
         If intDaysLeft < 0 Then
             intDaysLeft = DateDiff(DateInterval.Day, Today, DateSerial(Now.Year + 1, DatumString.Substring(0, 2), DatumString.Substring(2, 2)))
         End If
@@ -310,9 +310,8 @@ Partial Public Class Form1
 #End Region
 
     Public Sub Delay(ByVal dblMilisecs As Double)
-        Dim time1 As DateTime = Now.AddSeconds(1.1574074074074073E-05)
         Dim time2 As DateTime
-        time2 = Now.AddSeconds(1.1574074074074073E-05).AddMilliseconds(dblMilisecs)
+        time2 = Now.AddMilliseconds(dblMilisecs)
         Do Until Now > time2
             Application.DoEvents()
         Loop
